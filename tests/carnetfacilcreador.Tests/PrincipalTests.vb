@@ -1,0 +1,48 @@
+Public Class PrincipalTests
+    <Fact>
+    Public Sub FirstStartInstallsOnceAndTheMainWindowOpensEachForm()
+        Ui.Run(Sub()
+                   Using dialogs As New Dialogs()
+                       Forms.Principal.Show()
+                       Assert.Equal({"Se Instalo la aplicacion para su correcta funcionalidad"}, dialogs.Messages)
+                       Assert.True(File.Exists(Installed("imagenes\default.jpg")))
+                       Assert.Equal("", File.ReadAllText(Installed("carnets.txt")))
+                       Assert.Equal("000", File.ReadAllText(Installed("ingresados.txt")))
+                       Forms.Principal = Nothing
+                       Forms.Principal.Show()
+                       Assert.Single(dialogs.Messages)
+                   End Using
+                   Dim main As carnetfacilcreador.Principal = Forms.Principal
+                   main.nuevo.PerformClick()
+                   Assert.True(Forms.inicio.Visible)
+                   Assert.False(main.Visible)
+                   main.Show()
+                   main.existente.PerformClick()
+                   Assert.True(Forms.revisarcarnet.Visible)
+                   Assert.False(main.Visible)
+                   main.Show()
+                   main.revisar.PerformClick()
+                   Assert.True(Forms.carnetingresados.Visible)
+                   Assert.False(main.Visible)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ClosingTheMainWindowMinimisesItToTheTrayAndAbrirRestoresIt()
+        Ui.Run(Sub()
+                   Using New Dialogs()
+                       Forms.Principal.Show()
+                   End Using
+                   Dim main As carnetfacilcreador.Principal = Forms.Principal
+                   main.Close()
+                   Assert.False(main.IsDisposed)
+                   Assert.True(WaitFor(Function() main.WindowState = FormWindowState.Minimized))
+                   Assert.True(main.notificaciones.Visible)
+                   Assert.False(main.ShowInTaskbar)
+                   main.AbrirToolStripMenuItem.PerformClick()
+                   Assert.True(WaitFor(Function() main.WindowState = FormWindowState.Normal))
+                   Assert.False(main.notificaciones.Visible)
+                   Assert.True(main.ShowInTaskbar)
+               End Sub)
+    End Sub
+End Class
