@@ -28,19 +28,14 @@ Public Class PrincipalTests
     End Sub
 
     <Fact>
-    Public Sub ClosingTheMainWindowMinimisesItToTheTrayAndAbrirRestoresIt()
+    Public Sub ClosingTheMainWindowHidesItToTheTrayAndAbrirRestoresIt()
         Ui.Run(Sub()
-                   Using New Dialogs()
-                       Forms.Principal.Show()
-                   End Using
-                   Dim main As carnetfacilcreador.Principal = Forms.Principal
+                   Dim main As carnetfacilcreador.Principal = Start()
                    main.Close()
                    Assert.False(main.IsDisposed)
-                   Assert.True(WaitFor(Function() main.WindowState = FormWindowState.Minimized))
                    Assert.True(main.notificaciones.Visible)
                    Assert.False(main.ShowInTaskbar)
                    main.AbrirToolStripMenuItem.PerformClick()
-                   Assert.True(WaitFor(Function() main.WindowState = FormWindowState.Normal))
                    Assert.False(main.notificaciones.Visible)
                    Assert.True(main.ShowInTaskbar)
                End Sub)
