@@ -69,6 +69,7 @@ Public Class inicio
             apellido = miapellido.Text
             genero = migenero.Text
             edad = miedad.Text
+            fecha = mifecha.Text
             If tipocodigo = "aleatorio" Then
                 Dim xal As New Random
                 ' Next(1, 1000) returns 1 to 999, so Format "000" always yields exactly three
@@ -182,6 +183,7 @@ Public Class inicio
         Else
             ' The copy is always named with .jpg, whatever format was picked.
             My.Computer.FileSystem.CopyFile(imagenrutainicial, rutaimagenes + codigo + ".jpg")
+            imagendefaultono = "no"
             codigorutaimage = rutaimagenes + codigo + ".jpg"
         End If
         laimagenes = codigorutaimage

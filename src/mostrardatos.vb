@@ -38,9 +38,9 @@ Public Class mostrardatos
             ' Every call appends one more comma-joined line, so saving this form twice writes the
             ' same record twice; the last field is only the photo file name, without its folder.
             añadirfinal.Write(nomapelli.Text + "," + genero.Text + "," + edad.Text + "," + fecha.Text + "," + micarnet.Text + "," + imagenparaguardar + vbCrLf)
-            ' ingresados.txt is overwritten, not appended, and holds only the counter padded to
-            ' three digits, e.g. 7 becomes "007".
-            escribir.Write(Format(inicio.contadorcarnets, "000"))
+            ' ingresados.txt is overwritten, not appended, and holds only the count that includes
+            ' this card, padded to three digits, e.g. 7 becomes "007".
+            escribir.Write(Format(inicio.contadorcarnets + 1, "000"))
             escribir.Close()
             añadirfinal.Close()
             escribir = Nothing

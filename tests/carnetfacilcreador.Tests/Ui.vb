@@ -32,20 +32,37 @@ Module Ui
                                      End Try
                                  End Sub)
         thread.SetApartmentState(ApartmentState.STA)
+        thread.IsBackground = True
         thread.Start()
-        thread.Join()
+        If Not thread.Join(TimeSpan.FromSeconds(60)) Then Throw New TimeoutException("a window is still waiting for an answer")
         If failure IsNot Nothing Then Throw New Exception(failure.Message, failure)
     End Sub
 
-    ''' <summary>Lets the window manager answer: pumps messages until the condition holds, 5 s at most.</summary>
-    Public Function WaitFor(ByVal condition As Func(Of Boolean)) As Boolean
-        Dim deadline As Date = Date.Now.AddSeconds(5)
-        Do Until condition() OrElse Date.Now > deadline
+    ''' <summary>Starts the program as a user does: the main window, with a first start's message answered.</summary>
+    Public Function Start() As carnetfacilcreador.Principal
+        Using New Dialogs()
+            Forms.Principal.Show()
+        End Using
+        Return Forms.Principal
+    End Function
+
+    ''' <summary>Answers an open-file dialog, once it has listed its folder, by typing the file's path and pressing Open.</summary>
+    Public Function Choose(ByVal file As String) As Action(Of Form)
+        Return Sub(dialog)
+                   Pump(1)
+                   dialog.Controls.OfType(Of ComboBox)().First(Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.Text = "").Text = file
+                   dialog.Controls.OfType(Of Button)().First(Function(b) b.Text = "Open").PerformClick()
+               End Sub
+    End Function
+
+    ''' <summary>Pumps messages for a while, so that a window can finish what it started.</summary>
+    Public Sub Pump(ByVal seconds As Double)
+        Dim deadline As Date = Date.Now.AddSeconds(seconds)
+        Do While Date.Now < deadline
             Application.DoEvents()
             Thread.Sleep(20)
         Loop
-        Return condition()
-    End Function
+    End Sub
 
     ''' <summary>The file the program writes under its install folder.</summary>
     Public Function Installed(ByVal name As String) As String
@@ -57,12 +74,13 @@ End Module
 ''' Answers, in order, the modal windows that open while it lives: a message box gets the next answer
 ''' (a DialogResult, OK when none is left) and its text goes to Messages; any other window goes to the
 ''' next answer, an Action(Of Form), and its name to Messages (it is closed when no action is left).
+''' A window shown again has a new handle, and counts as a new one.
 ''' </summary>
 Public Class Dialogs
     Implements IDisposable
     Public ReadOnly Messages As New List(Of String)
     Private ReadOnly answers As Queue(Of Object)
-    Private ReadOnly seen As New HashSet(Of Form)
+    Private ReadOnly seen As New HashSet(Of IntPtr)
     Private WithEvents timer As New Windows.Forms.Timer With {.Interval = 30}
 
     Public Sub New(ByVal ParamArray answers() As Object)
@@ -72,7 +90,7 @@ Public Class Dialogs
 
     Private Sub timer_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles timer.Tick
         For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
-            If f.Modal AndAlso f.Visible AndAlso seen.Add(f) Then f.BeginInvoke(New Action(Sub() Answer(f)))
+            If f.Modal AndAlso f.Visible AndAlso seen.Add(f.Handle) Then f.BeginInvoke(New Action(Sub() Answer(f)))
         Next
     End Sub
 
@@ -84,7 +102,12 @@ Public Class Dialogs
             f.DialogResult = If(reply Is Nothing, DialogResult.OK, CType(reply, DialogResult))
         Else
             Messages.Add(f.Name)
-            If TypeOf reply Is Action(Of Form) Then CType(reply, Action(Of Form))(f) Else f.Close()
+            Try
+                If TypeOf reply Is Action(Of Form) Then CType(reply, Action(Of Form))(f) Else f.Close()
+            Catch ex As Exception
+                Messages.Add(ex.ToString())
+                f.Close()
+            End Try
         End If
     End Sub
 
