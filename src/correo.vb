@@ -22,7 +22,7 @@ Public Class correo
             msg.Body = "Hola," + inicio.nombre + " tu codigo es:" + inicio.codigo + vbCrLf + vbCrLf + "Saludos, Carnet Facil Creador By Lmarin. Programacion 2"
 
             ' Creacion objeto SmtpClient
-            Dim client As New SmtpClient("smtp.gmail.com") ' especificamos el servidor de correo
+            Dim client As New SmtpClient(My.Settings.servidorcorreo) ' especificamos el servidor de correo
 
             ' Port 587 with EnableSsl starts TLS on the plain connection before logging in.
             client.Port = 587

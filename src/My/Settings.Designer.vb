@@ -42,6 +42,15 @@ Namespace My
                 Return defaultInstance
             End Get
         End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("smtp.gmail.com")>  _
+        Public ReadOnly Property servidorcorreo() As String
+            Get
+                Return CType(Me("servidorcorreo"),String)
+            End Get
+        End Property
     End Class
 End Namespace
 

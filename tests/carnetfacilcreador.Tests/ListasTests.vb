@@ -1,5 +1,4 @@
 Imports System.Drawing
-Imports System.Reflection
 Imports carnetfacilcreador
 
 ''' <summary>Checking a card by its code (revisarcarnet) and the list of all cards (carnetingresados, datossele).</summary>
@@ -72,7 +71,7 @@ Public Class ListasTests
                                                               End Sub))
                        f.listacarnet.Items(1).Selected = True
                        f.listacarnet.Items(1).Focused = True
-                       GetType(Control).GetMethod("OnMouseDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.listacarnet, {New MouseEventArgs(MouseButtons.Left, 2, 5, 5, 0)})
+                       Raise(f.listacarnet, "OnMouseDoubleClick", New MouseEventArgs(MouseButtons.Left, 2, 5, 5, 0))
                        Assert.Equal({"datossele"}, d.Messages)
                    End Using
                    Assert.Equal($"2|LG0100220{year}|LUIS GOMEZ|HOMBRE|20|06/06/2021|True", details)

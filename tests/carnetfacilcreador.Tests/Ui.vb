@@ -55,6 +55,11 @@ Module Ui
                End Sub
     End Function
 
+    ''' <summary>Raises a control's event as the user's mouse does, through its protected On... method.</summary>
+    Public Sub Raise(ByVal control As Control, ByVal method As String, ByVal e As EventArgs)
+        GetType(Control).GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(control, {e})
+    End Sub
+
     ''' <summary>Pumps messages for a while, so that a window can finish what it started.</summary>
     Public Sub Pump(ByVal seconds As Double)
         Dim deadline As Date = Date.Now.AddSeconds(seconds)
