@@ -35,8 +35,10 @@ def main():
     os.makedirs(folder, exist_ok=True)
     cert, key = os.path.join(folder, "cert.pem"), os.path.join(folder, "key.pem")
     subprocess.run(["openssl", "req", "-x509", "-newkey", "rsa:2048", "-nodes", "-days", "30",
-                    "-subj", "/CN=localhost", "-addext", "subjectAltName=DNS:localhost",
+                    "-subj", "/CN=localhost/OU=%d" % time.time_ns(), "-addext", "subjectAltName=DNS:localhost",
                     "-keyout", key, "-out", cert], check=True, capture_output=True)
+    # The name differs at each start: cert-sync files a certificate under its name's hash, and one
+    # that replaces another of the same name is dropped.
     subprocess.run(["cert-sync", "--quiet", "--user", cert], check=True, capture_output=True)
     context = ssl.SSLContext(ssl.PROTOCOL_TLS_SERVER)
     warnings.simplefilter("ignore", DeprecationWarning)

@@ -172,10 +172,7 @@ Public Class InicioTests
                    f.ButtonItem1.PerformClick()
                    Assert.True(Forms.carnetingresados.Visible)
                    Assert.False(f.Visible)
-                   f.Show()
-                   f.cerrarya.PerformClick()
-                   Assert.True(f.IsDisposed)
-                   Assert.True(Forms.Principal.Visible)
+                   CerrarReturnsToPrincipal(f.cerrarya)
                End Sub)
     End Sub
 End Class

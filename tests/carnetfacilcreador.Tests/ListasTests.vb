@@ -48,11 +48,7 @@ Public Class ListasTests
                    Next
                    Assert.Equal({False, False, False}, opened)
                    Assert.True(Forms.carnetingresados.Visible AndAlso Forms.inicio.Visible AndAlso Forms.Principal.Visible)
-                   Forms.Principal.Hide()
-                   f.Show()
-                   f.cerrarya.PerformClick()
-                   Assert.True(f.IsDisposed)
-                   Assert.True(Forms.Principal.Visible)
+                   CerrarReturnsToPrincipal(f.cerrarya)
                End Sub)
     End Sub
 
@@ -76,9 +72,7 @@ Public Class ListasTests
                    End Using
                    Assert.Equal($"2|LG0100220{year}|LUIS GOMEZ|HOMBRE|20|06/06/2021|True", details)
                    Assert.True(f.Visible)
-                   f.ButtonX2.PerformClick()
-                   Assert.True(f.IsDisposed)
-                   Assert.True(Forms.Principal.Visible)
+                   CerrarReturnsToPrincipal(f.ButtonX2)
                End Sub)
     End Sub
 

@@ -35,6 +35,8 @@ Module Ui
         thread.IsBackground = True
         thread.Start()
         If Not thread.Join(TimeSpan.FromSeconds(60)) Then Throw New TimeoutException("a window is still waiting for an answer")
+        Directory.SetCurrentDirectory(Path.GetTempPath())
+        Directory.Delete(folder, True)
         If failure IsNot Nothing Then Throw New Exception(failure.Message, failure)
     End Sub
 
@@ -54,6 +56,16 @@ Module Ui
                    dialog.Controls.OfType(Of Button)().First(Function(b) b.Text = "Open").PerformClick()
                End Sub
     End Function
+
+    ''' <summary>Presses a form's Cerrar: the form closes and the main window shows again.</summary>
+    Public Sub CerrarReturnsToPrincipal(ByVal cerrar As Button)
+        Dim f As Form = cerrar.FindForm()
+        Forms.Principal.Hide()
+        f.Show()
+        cerrar.PerformClick()
+        Assert.True(f.IsDisposed)
+        Assert.True(Forms.Principal.Visible)
+    End Sub
 
     ''' <summary>Raises a control's event as the user's mouse does, through its protected On... method.</summary>
     Public Sub Raise(ByVal control As Control, ByVal method As String, ByVal e As EventArgs)
