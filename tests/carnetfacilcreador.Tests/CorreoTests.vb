@@ -11,11 +11,8 @@ Public Class CorreoTests
     Private Shared Function Mail(ByVal answer As Action(Of correo), ByVal ParamArray replies() As Object) As List(Of String)
         Assert.True(Directory.Exists(buzon), "start the mail stand-in through tests/run")
         carnetfacilcreador.My.MySettings.Default("servidorcorreo") = "localhost"
-        Start().nuevo.PerformClick()
-        Dim f As inicio = Forms.inicio
-        f.minombre.Text = "ANA"
-        f.miapellido.Text = "PEREZ"
-        f.miedad.Text = "30"
+        Dim f As inicio = NewCard()
+        Fill(f, "ANA", "PEREZ", "HOMBRE", "30")
         Dim show As Action(Of Form) = Sub(m)
                                           DirectCast(m, mostrardatos).ButtonItem6.PerformClick()
                                           DirectCast(m, mostrardatos).cerraraho.PerformClick()

@@ -3,18 +3,6 @@ Imports System.Text.RegularExpressions
 Imports carnetfacilcreador
 
 Public Class InicioTests
-    Private Shared Function NewCard() As inicio
-        Start().nuevo.PerformClick()
-        Return Forms.inicio
-    End Function
-
-    Private Shared Sub Fill(ByVal f As inicio, ByVal nombre As String, ByVal apellido As String, ByVal genero As String, ByVal edad As String)
-        f.minombre.Text = nombre
-        f.miapellido.Text = apellido
-        f.migenero.Text = genero
-        f.miedad.Text = edad
-    End Sub
-
     ''' <summary>Notes the card that mostrardatos shows; then saves it with Guardar Codigo and closes it, or just closes it.</summary>
     Private Shared Function Card(ByVal shown As List(Of String), ByVal save As Boolean) As Action(Of Form)
         Return Sub(m)

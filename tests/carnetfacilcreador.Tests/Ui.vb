@@ -48,6 +48,20 @@ Module Ui
         Return Forms.Principal
     End Function
 
+    ''' <summary>Starts the program and opens Nuevo Carnet.</summary>
+    Public Function NewCard() As carnetfacilcreador.inicio
+        Start().nuevo.PerformClick()
+        Return Forms.inicio
+    End Function
+
+    ''' <summary>Types a card's data into inicio.</summary>
+    Public Sub Fill(ByVal f As carnetfacilcreador.inicio, ByVal nombre As String, ByVal apellido As String, ByVal genero As String, ByVal edad As String)
+        f.minombre.Text = nombre
+        f.miapellido.Text = apellido
+        f.migenero.Text = genero
+        f.miedad.Text = edad
+    End Sub
+
     ''' <summary>Answers an open-file dialog, once it has listed its folder, by typing the file's path and pressing Open.</summary>
     Public Function Choose(ByVal file As String) As Action(Of Form)
         Return Sub(dialog)
