@@ -5,7 +5,7 @@ Public Class mostrardatos
     Dim ruta As String = Principal.rutainstalacion
     Dim imagenparaguardar As String
     ''' <summary>
-    ''' Holds "si" once a save has succeeded and "no" otherwise.
+    ''' Holds "si" once a save of the card shown has succeeded and "no" otherwise.
     ''' </summary>
     Dim guardadoactual As String = "no"
     Private Sub mostrardatos_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -71,6 +71,10 @@ Public Class mostrardatos
 
     End Sub
     Public Sub cargardatosformualrioanterior()
+        ' Each card shown starts unsaved, as the designer starts the form.
+        guardadoactual = "no"
+        confirmacion.Visible = False
+        echo.Visible = False
         Me.Text = "Hey " + inicio.nombre + " Los datos que escribiste son estos..."
         ' Shows the number this card will take, one past the current count, e.g. 4 shows "5".
         estudiantenu.Text = inicio.contadorcarnets + 1

@@ -119,34 +119,34 @@ Public Class InicioTests
     End Sub
 
     <Fact>
-    Public Sub CerrarAsksToSaveUntilTheCardIsSaved()
+    Public Sub CerrarAsksToSaveUntilTheCardIsSavedAndTheNextCardStartsUnsaved()
         Ui.Run(Sub()
                    Dim f As inicio = NewCard()
                    Dim openAfterYes As Boolean
+                   Dim nextShownSaved As Boolean = True
                    Dim yesThenClose As Action(Of Form) = Sub(m)
                                                              Dim c As mostrardatos = DirectCast(m, mostrardatos)
                                                              c.cerraraho.PerformClick()
                                                              openAfterYes = c.Visible
                                                              c.cerraraho.PerformClick()
                                                          End Sub
-                   Using d As New Dialogs(yesThenClose, DialogResult.Yes, Nothing)
+                   Dim noCloses As Action(Of Form) = Sub(m)
+                                                         Dim c As mostrardatos = DirectCast(m, mostrardatos)
+                                                         nextShownSaved = c.confirmacion.Visible OrElse c.echo.Visible
+                                                         c.cerraraho.PerformClick()
+                                                     End Sub
+                   Dim ask As String = "Deseas guardar los cambios antes de cerrar esta ventana."
+                   Using d As New Dialogs(yesThenClose, DialogResult.Yes, Nothing, noCloses, DialogResult.No)
                        Fill(f, "ANA", "PEREZ", "MUJER", "30")
                        f.btngenerar2.PerformClick()
-                       Assert.Equal({"mostrardatos", "Deseas guardar los cambios antes de cerrar esta ventana.", "Alumno guardado exitosamente"}, d.Messages)
+                       Fill(f, "LUIS", "GOMEZ", "HOMBRE", "20")
+                       f.btngenerar2.PerformClick()
+                       Assert.Equal({"mostrardatos", ask, "Alumno guardado exitosamente", "mostrardatos", ask}, d.Messages)
                    End Using
                    Assert.True(openAfterYes)
+                   Assert.False(nextShownSaved)
                    Assert.False(Forms.mostrardatos.Visible)
                    Assert.Single(File.ReadAllLines(Installed("carnets.txt")))
-               End Sub)
-        Ui.Run(Sub()
-                   Dim f As inicio = NewCard()
-                   Using d As New Dialogs(New Action(Of Form)(Sub(m) DirectCast(m, mostrardatos).cerraraho.PerformClick()), DialogResult.No)
-                       Fill(f, "ANA", "PEREZ", "MUJER", "30")
-                       f.btngenerar2.PerformClick()
-                       Assert.Equal(2, d.Messages.Count)
-                   End Using
-                   Assert.False(Forms.mostrardatos.Visible)
-                   Assert.Empty(File.ReadAllText(Installed("carnets.txt")))
                End Sub)
     End Sub
 
