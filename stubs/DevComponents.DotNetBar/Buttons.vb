@@ -2,8 +2,15 @@
 ' its sub-items down as a menu, and the items of that menu.
 Namespace DevComponents.DotNetBar
 
+    ''' <summary>A form that, as on Windows, lets Application.Exit close it: Mono raises Closing there too,
+    ''' so a closing whose reason is ApplicationExitCall is not cancelled.</summary>
     Public Class Office2007Form
         Inherits Form
+
+        Protected Overrides Sub OnFormClosing(ByVal e As FormClosingEventArgs)
+            If e.CloseReason = CloseReason.ApplicationExitCall Then e.Cancel = False
+            MyBase.OnFormClosing(e)
+        End Sub
     End Class
 
     Public Class BaseItem

@@ -27,6 +27,32 @@ Public Class PrincipalTests
                End Sub)
     End Sub
 
+    ''' <summary>Runs the program as its own start does; in its loop, opens Nuevo Carnet, shows the
+    ''' main window again and presses one of its Salir.</summary>
+    Private Shared Sub Salir(ByVal salir As Action(Of carnetfacilcreador.Principal))
+        Ui.Run(Sub()
+                   Dim main As carnetfacilcreador.Principal = Start()
+                   Using timer As New Timer With {.Interval = 100, .Enabled = True}
+                       AddHandler timer.Tick, Sub()
+                                                  timer.Stop()
+                                                  main.nuevo.PerformClick()
+                                                  main.Show()
+                                                  salir(main)
+                                              End Sub
+                       Dim program As New carnetfacilcreador.My.MyApplication()
+                       program.Run(New String() {})
+                   End Using
+                   Assert.True(main.IsDisposed)
+                   Assert.Empty(Application.OpenForms.OfType(Of DevComponents.DotNetBar.Office2007Form)())
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub SalirEndsTheProgramFromTheWindowAndFromTheTrayMenu()
+        Salir(Sub(main) main.salira.PerformClick())
+        Salir(Sub(main) main.SalirToolStripMenuItem.PerformClick())
+    End Sub
+
     <Fact>
     Public Sub ClosingTheMainWindowHidesItToTheTrayAndAbrirRestoresIt()
         Ui.Run(Sub()
