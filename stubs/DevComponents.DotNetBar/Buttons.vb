@@ -2,14 +2,38 @@
 ' its sub-items down as a menu, and the items of that menu.
 Namespace DevComponents.DotNetBar
 
-    ''' <summary>A form that, as on Windows, lets Application.Exit close it: Mono raises Closing there too,
-    ''' so a closing whose reason is ApplicationExitCall is not cancelled.</summary>
+    ''' <summary>A form that Application.Exit closes as on Windows, where Exit raises no Closing event: Mono
+    ''' raises it while Exit holds the lock on Application.OpenForms, so it is not raised then. Mono also
+    ''' drops a form from OpenForms, the forms Exit closes, when its handle is recreated (as ShowInTaskbar
+    ''' does), so the form is put back there, where Windows keeps it. And Mono's NotifyIcon does not join the
+    ''' container it is given, so the form disposes its tray icons itself; left to the finalizer, a tray
+    ''' icon still shown crashes the end of the program.</summary>
     Public Class Office2007Form
         Inherits Form
+        Private recreating As Boolean
 
-        Protected Overrides Sub OnFormClosing(ByVal e As FormClosingEventArgs)
-            If e.CloseReason = CloseReason.ApplicationExitCall Then e.Cancel = False
-            MyBase.OnFormClosing(e)
+        Protected Overrides Sub OnClosing(ByVal e As ComponentModel.CancelEventArgs)
+            If Not Threading.Monitor.IsEntered(Application.OpenForms) Then MyBase.OnClosing(e)
+        End Sub
+
+        Protected Overrides Sub OnHandleDestroyed(ByVal e As EventArgs)
+            recreating = RecreatingHandle
+            MyBase.OnHandleDestroyed(e)
+        End Sub
+
+        Protected Overrides Sub OnHandleCreated(ByVal e As EventArgs)
+            MyBase.OnHandleCreated(e)
+            If recreating Then GetType(Application).GetMethod("AddForm", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).Invoke(Nothing, {Me})
+            recreating = False
+        End Sub
+
+        Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+            If disposing Then
+                For Each field As Reflection.FieldInfo In Me.GetType().GetFields(Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                    If field.FieldType Is GetType(NotifyIcon) Then CType(field.GetValue(Me), NotifyIcon)?.Dispose()
+                Next
+            End If
+            MyBase.Dispose(disposing)
         End Sub
     End Class
 

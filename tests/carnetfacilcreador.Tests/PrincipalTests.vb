@@ -28,10 +28,12 @@ Public Class PrincipalTests
     End Sub
 
     ''' <summary>Runs the program as its own start does; in its loop, opens Nuevo Carnet, shows the
-    ''' main window again and presses one of its Salir.</summary>
+    ''' main window again and ends the program with salir.</summary>
     Private Shared Sub Salir(ByVal salir As Action(Of carnetfacilcreador.Principal))
         Ui.Run(Sub()
                    Dim main As carnetfacilcreador.Principal = Start()
+                   Dim trayIconGone As Boolean
+                   AddHandler main.notificaciones.Disposed, Sub() trayIconGone = True
                    Using timer As New Timer With {.Interval = 100, .Enabled = True}
                        AddHandler timer.Tick, Sub()
                                                   timer.Stop()
@@ -43,6 +45,7 @@ Public Class PrincipalTests
                        program.Run(New String() {})
                    End Using
                    Assert.True(main.IsDisposed)
+                   Assert.True(trayIconGone)
                    Assert.Empty(Application.OpenForms.OfType(Of DevComponents.DotNetBar.Office2007Form)())
                End Sub)
     End Sub
@@ -50,7 +53,10 @@ Public Class PrincipalTests
     <Fact>
     Public Sub SalirEndsTheProgramFromTheWindowAndFromTheTrayMenu()
         Salir(Sub(main) main.salira.PerformClick())
-        Salir(Sub(main) main.SalirToolStripMenuItem.PerformClick())
+        Salir(Sub(main)
+                  main.Close()
+                  main.SalirToolStripMenuItem.PerformClick()
+              End Sub)
     End Sub
 
     <Fact>
