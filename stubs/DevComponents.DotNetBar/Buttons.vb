@@ -1,5 +1,5 @@
-' Stand-in for DevComponents DotNetBar (a commercial library no registry serves): a button that drops
-' its sub-items down as a menu, and the items of that menu.
+' Stand-in for DevComponents DotNetBar (a commercial library no registry serves): the forms' base, a
+' button that drops its sub-items down as a menu from its arrow part, and the items of that menu.
 Namespace DevComponents.DotNetBar
 
     ''' <summary>A form that Application.Exit closes as on Windows, where Exit raises no Closing event: Mono
@@ -57,9 +57,13 @@ Namespace DevComponents.DotNetBar
         Public Property PopupAnimation As ePopupAnimation
     End Class
 
+    ''' <summary>A button; with sub-items, a split button: a click on the drop-down arrow part at its right
+    ''' edge drops the sub-items down as a menu (choosing one raises its Click), a click elsewhere raises
+    ''' Click.</summary>
     Public Class ButtonX
         Inherits Button
         Private ReadOnly menu As New ContextMenuStrip()
+        Private pressedOnArrow As Boolean
         Public Property ColorTable As eButtonColor
         Public ReadOnly Property SubItems As New List(Of BaseItem)
 
@@ -67,16 +71,45 @@ Namespace DevComponents.DotNetBar
             TextImageRelation = TextImageRelation.ImageBeforeText
         End Sub
 
-        ''' <summary>Raises Click, then drops the sub-items down; choosing one raises its Click.</summary>
+        Private ReadOnly Property ArrowPart As Rectangle
+            Get
+                Return New Rectangle(Width - 16, 0, 16, Height)
+            End Get
+        End Property
+
+        Protected Overrides Sub OnMouseDown(ByVal e As MouseEventArgs)
+            pressedOnArrow = SubItems.Count > 0 AndAlso ArrowPart.Contains(e.Location)
+            MyBase.OnMouseDown(e)
+        End Sub
+
+        Protected Overrides Sub OnMouseUp(ByVal e As MouseEventArgs)
+            MyBase.OnMouseUp(e)
+            pressedOnArrow = False
+        End Sub
+
         Protected Overrides Sub OnClick(ByVal e As EventArgs)
-            MyBase.OnClick(e)
-            If SubItems.Count = 0 OrElse IsDisposed OrElse Not Visible Then Return
+            If Not pressedOnArrow Then
+                MyBase.OnClick(e)
+                Return
+            End If
             menu.Items.Clear()
             For Each item As BaseItem In SubItems
                 Dim chosen As BaseItem = item
                 menu.Items.Add(item.Text, item.Image, Sub() chosen.PerformClick())
             Next
             menu.Show(Me, New Point(0, Height))
+        End Sub
+
+        Protected Overrides Sub OnPaint(ByVal e As PaintEventArgs)
+            MyBase.OnPaint(e)
+            If SubItems.Count = 0 Then Return
+            Dim part As Rectangle = ArrowPart
+            Dim x As Integer = part.Left + part.Width \ 2
+            Dim y As Integer = part.Top + part.Height \ 2
+            e.Graphics.DrawLine(SystemPens.ControlDark, part.Left, part.Top + 4, part.Left, part.Bottom - 5)
+            Using brush As New SolidBrush(ForeColor)
+                e.Graphics.FillPolygon(brush, {New Point(x - 4, y - 2), New Point(x + 4, y - 2), New Point(x, y + 2)})
+            End Using
         End Sub
     End Class
 
