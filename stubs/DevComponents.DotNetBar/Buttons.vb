@@ -10,21 +10,14 @@ Namespace DevComponents.DotNetBar
     ''' icon still shown crashes the end of the program.</summary>
     Public Class Office2007Form
         Inherits Form
-        Private recreating As Boolean
 
         Protected Overrides Sub OnClosing(ByVal e As ComponentModel.CancelEventArgs)
             If Not Threading.Monitor.IsEntered(Application.OpenForms) Then MyBase.OnClosing(e)
         End Sub
 
-        Protected Overrides Sub OnHandleDestroyed(ByVal e As EventArgs)
-            recreating = RecreatingHandle
-            MyBase.OnHandleDestroyed(e)
-        End Sub
-
         Protected Overrides Sub OnHandleCreated(ByVal e As EventArgs)
             MyBase.OnHandleCreated(e)
-            If recreating Then GetType(Application).GetMethod("AddForm", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).Invoke(Nothing, {Me})
-            recreating = False
+            If RecreatingHandle Then GetType(Application).GetMethod("AddForm", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).Invoke(Nothing, {Me})
         End Sub
 
         Protected Overrides Sub Dispose(ByVal disposing As Boolean)
