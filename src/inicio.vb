@@ -182,7 +182,7 @@ Public Class inicio
             imagendefaultono = "si"
         Else
             ' The copy is always named with .jpg, whatever format was picked.
-            My.Computer.FileSystem.CopyFile(imagenrutainicial, rutaimagenes + codigo + ".jpg")
+            My.Computer.FileSystem.CopyFile(imagenrutainicial, rutaimagenes + codigo + ".jpg", True)
             imagendefaultono = "no"
             codigorutaimage = rutaimagenes + codigo + ".jpg"
         End If

@@ -95,7 +95,7 @@ Public Class InicioTests
     End Sub
 
     <Fact>
-    Public Sub AChosenPhotoIsCopiedUnderTheCodeEvenAfterADefaultCard()
+    Public Sub AChosenPhotoIsCopiedUnderTheCodeEvenAfterADefaultCardAndAgainForTheSameUnsavedCode()
         Ui.Run(Sub()
                    Dim photo As String = Path.GetFullPath("foto.jpg")
                    Using b As New Bitmap(20, 30)
@@ -103,18 +103,21 @@ Public Class InicioTests
                    End Using
                    Dim f As inicio = NewCard()
                    Dim shown As New List(Of String)
-                   Using New Dialogs(Card(shown, False), DialogResult.No, Choose(photo), Card(shown, True))
+                   Using New Dialogs(Card(shown, False), DialogResult.No, Choose(photo), Card(shown, False), DialogResult.No, Card(shown, True))
                        Fill(f, "ANA", "PEREZ", "MUJER", "30")
                        f.btngenerar1.PerformClick()
                        f.cargarimagen()
                        Assert.False(f.cargarinfo.Visible)
                        Fill(f, "LUIS", "GOMEZ", "HOMBRE", "20")
                        f.btngenerar2.PerformClick()
+                       f.btngenerar2.PerformClick()
                    End Using
                    Dim code As String = $"LG0100120{Date.Now.Year}"
-                   Assert.EndsWith($"|{code}|20", shown(1))
+                   Assert.Equal(shown(1), shown(2))
+                   Assert.EndsWith($"|{code}|20", shown(2))
+                   Assert.Equal("saved True", shown(3))
                    Assert.Equal(File.ReadAllBytes(photo), File.ReadAllBytes(Installed($"imagenes\{code}.jpg")))
-                   Assert.EndsWith($",{code},{code}.jpg", File.ReadAllText(Installed("carnets.txt")).TrimEnd())
+                   Assert.EndsWith($",{code},{code}.jpg", File.ReadAllLines(Installed("carnets.txt")).Single())
                End Sub)
     End Sub
 
