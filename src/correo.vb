@@ -27,7 +27,7 @@ Public Class correo
             ' Port 587 with EnableSsl starts TLS on the plain connection before logging in.
             client.Port = 587
             client.EnableSsl = True
-            client.Credentials = New System.Net.NetworkCredential("remitente@correo.example", "PASSWORD_PLACEHOLDER") ' Quien realiza el envio
+            client.Credentials = New System.Net.NetworkCredential("remitente@correo.example", My.Settings.clavecorreo) ' Quien realiza el envio
 
             client.Send(msg) ' en consecuencia .. enviamos el mensaje
             MsgBox("Se envio el codigo exitosamente, revisa tu correo.!", MsgBoxStyle.Information, "Enviado Exitosamente..")

@@ -51,6 +51,15 @@ Namespace My
                 Return CType(Me("servidorcorreo"),String)
             End Get
         End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("")>  _
+        Public ReadOnly Property clavecorreo() As String
+            Get
+                Return CType(Me("clavecorreo"),String)
+            End Get
+        End Property
     End Class
 End Namespace
 
