@@ -39,18 +39,18 @@ Public Class Principal
     End Sub
     Function instalacion() As Boolean
 
-        ' Setup runs only when the folder is missing; if the folder exists but files inside were
-        ' deleted, nothing is recreated.
-        If My.Computer.FileSystem.DirectoryExists(rutainstalacion) = True Then
+        ' Setup runs until ingresados.txt, the last file it makes, exists; if other files inside
+        ' were deleted later, nothing is recreated.
+        If My.Computer.FileSystem.FileExists(rutainstalacion & "ingresados.txt") = True Then
 
 
             Return True
         Else
             My.Computer.FileSystem.CreateDirectory(rutainstalacion)
             My.Computer.FileSystem.CreateDirectory(rutainstalacion & "imagenes")
-            ' The relative source path resolves against the current directory, not the executable
-            ' folder, and CopyFile throws if the file is absent.
-            My.Computer.FileSystem.CopyFile("default.jpg", rutainstalacion & "imagenes\default.jpg")
+            ' The source is the executable's folder; CopyFile throws if the file is absent, and the
+            ' next start runs setup again.
+            My.Computer.FileSystem.CopyFile(System.IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "default.jpg"), rutainstalacion & "imagenes\default.jpg", True)
             ' Opening in append mode with an empty write just creates an empty file.
             Using sw As New System.IO.StreamWriter(rutainstalacion & "carnets.txt", True)
                 sw.Write("")
@@ -103,11 +103,13 @@ Public Class Principal
 
     End Sub
 
-    Private Sub principal_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
-        ' Closing is always cancelled, so the window only hides to the tray and the app ends only
-        ' through Application.Exit.
-        e.Cancel = True
-        minimizar()
+    Private Sub principal_Closing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        ' Only the user's own close is cancelled, so the window hides to the tray; Application.Exit,
+        ' Windows shutting down and the like end the app.
+        If e.CloseReason = CloseReason.UserClosing Then
+            e.Cancel = True
+            minimizar()
+        End If
 
     End Sub
 

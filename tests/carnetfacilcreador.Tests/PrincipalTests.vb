@@ -1,11 +1,13 @@
 Public Class PrincipalTests
     <Fact>
-    Public Sub FirstStartInstallsOnceAndTheMainWindowOpensEachForm()
+    Public Sub FirstStartFromAnotherFolderAfterAFailedOneInstallsOnceAndTheMainWindowOpensEachForm()
         Ui.Run(Sub()
+                   Directory.CreateDirectory(Installed(""))
+                   File.Delete("default.jpg")
                    Using dialogs As New Dialogs()
                        Forms.Principal.Show()
                        Assert.Equal({"Se Instalo la aplicacion para su correcta funcionalidad"}, dialogs.Messages)
-                       Assert.True(File.Exists(Installed("imagenes\default.jpg")))
+                       Assert.Equal(File.ReadAllBytes(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "default.jpg")), File.ReadAllBytes(Installed("imagenes\default.jpg")))
                        Assert.Equal("", File.ReadAllText(Installed("carnets.txt")))
                        Assert.Equal("000", File.ReadAllText(Installed("ingresados.txt")))
                        Forms.Principal = Nothing
