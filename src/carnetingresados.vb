@@ -60,6 +60,7 @@ Public Class carnetingresados
             Loop
             lector.Close()
         Catch ex As Exception
+            If lector IsNot Nothing Then lector.Close()
             MsgBox("No se pudo cargar la lista de los carnet debido a un error inesperado", MsgBoxStyle.Critical, "Error al cargar carnets")
         End Try
     End Sub
@@ -68,8 +69,12 @@ Public Class carnetingresados
     End Sub
 
     Private Sub cajabusca_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cajabusca.TextChanged
-        ' Only the first match is marked. The search also checks subitems and matches text that
-        ' starts with the typed value.
+        ' Only the first match is marked, and the rows an earlier search marked are reset. The
+        ' search also checks subitems and matches text that starts with the typed value.
+        For Each fila As ListViewItem In listacarnet.Items
+            fila.Selected = False
+            fila.ForeColor = listacarnet.ForeColor
+        Next
         Dim items As ListViewItem = listacarnet.FindItemWithText(cajabusca.Text)
         If Not items Is Nothing Then
             items.Selected = True

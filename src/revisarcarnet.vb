@@ -34,16 +34,18 @@ Public Class revisarcarnet
                 miarreglo = Split(line, ",")
 
                 ' Field 4 holds the card code. Fields 0 to 3 are name, sex, age and entry date,
-                ' and field 5 is the image file name. Every matching line overwrites the labels,
-                ' so the last match in the file is what stays shown. With no match, the previous
-                ' values remain.
-                If (miarreglo(4) = caja.Text) Then
+                ' and field 5 is the image file name; a blank or shorter line is skipped. Every
+                ' matching line overwrites the labels, so the last match in the file is what stays
+                ' shown. With no match, the previous values remain.
+                If (miarreglo.Length > 5 AndAlso miarreglo(4) = caja.Text) Then
                     carnet.Text = miarreglo(4)
                     nombre.Text = miarreglo(0)
                     genero.Text = miarreglo(1)
                     edad.Text = miarreglo(2)
                     fechaingreso.Text = miarreglo(3)
+                    Dim anterior As Image = imagencarga.Image
                     imagencarga.Image = Bitmap.FromFile(inicio.rutaimagenes & miarreglo(5))
+                    If anterior IsNot Nothing Then anterior.Dispose()
                     imagencarga.SizeMode = PictureBoxSizeMode.StretchImage
 
 

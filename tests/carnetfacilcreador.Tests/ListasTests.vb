@@ -22,9 +22,9 @@ Public Class ListasTests
     End Function
 
     <Fact>
-    Public Sub ACodeShowsItsCardAndPhotoAndAnUnknownCodeLeavesIt()
+    Public Sub ACodeShowsItsCardAndPhotoPastABlankLineAndAnUnknownCodeLeavesIt()
         Ui.Run(Sub()
-                   StartWith(first, second).existente.PerformClick()
+                   StartWith(first, "", second).existente.PerformClick()
                    Dim f As revisarcarnet = Forms.revisarcarnet
                    f.caja.Text = $"LG0100220{year}"
                    Dim shown As Func(Of String) = Function() String.Join("|", f.nombre.Text, f.genero.Text, f.edad.Text, f.fechaingreso.Text, f.imagencarga.Image.Height)
@@ -77,13 +77,16 @@ Public Class ListasTests
     End Sub
 
     <Fact>
-    Public Sub SearchMarksTheFirstMatchingRowRed()
+    Public Sub SearchMarksOnlyTheFirstMatchingRowRed()
         Ui.Run(Sub()
                    StartWith(first, second).revisar.PerformClick()
                    Dim f As carnetingresados = Forms.carnetingresados
+                   Dim marked As Func(Of String) = Function() String.Join("|", f.listacarnet.Items.Cast(Of ListViewItem)().Select(Function(i) $"{i.Selected} {i.ForeColor = Color.Red}"))
                    f.cajabusca.Text = "LUIS"
-                   Assert.True(f.listacarnet.Items(1).Selected)
-                   Assert.Equal({f.listacarnet.ForeColor, Color.Red}, f.listacarnet.Items.Cast(Of ListViewItem)().Select(Function(i) i.ForeColor))
+                   Assert.Equal("False False|True True", marked())
+                   f.cajabusca.Text = "ANA"
+                   Assert.Equal("True True|False False", marked())
+                   Assert.Equal(f.listacarnet.ForeColor, f.listacarnet.Items(1).ForeColor)
                End Sub)
     End Sub
 
