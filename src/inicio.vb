@@ -25,11 +25,11 @@ Public Class inicio
     End Sub
     Sub verncarnets()
         Try
-            Dim sr As New StreamReader(Principal.rutainstalacion & "ingresados.txt")
-            ' The first line of ingresados.txt must hold a whole number. Otherwise the conversion
-            ' throws and the error message is shown instead.
-            contadorcarnets = sr.ReadLine
-            sr.Close()
+            Using sr As New StreamReader(Principal.rutainstalacion & "ingresados.txt")
+                ' The first line of ingresados.txt must hold a whole number. Otherwise the conversion
+                ' throws and the error message is shown instead.
+                contadorcarnets = sr.ReadLine
+            End Using
         Catch ex As Exception
             MsgBox("No se puede acceder al registro de usuarios", MsgBoxStyle.Critical, "Informacion sobre cargado de datos.")
         End Try
@@ -166,7 +166,9 @@ Public Class inicio
             .FilterIndex = 2
             ' If the user clicked OK in the dialog, load the selected image.
             If (.ShowDialog() = System.Windows.Forms.DialogResult.OK) Then
+                Dim anterior As Image = PictureBox1.Image
                 PictureBox1.Image = Image.FromFile(.FileName)
+                If anterior IsNot Nothing Then anterior.Dispose()
                 PictureBox1.SizeMode = PictureBoxSizeMode.StretchImage
                 imagenrutainicial = dlg.FileName
                 cargarinfo.Visible = False

@@ -32,11 +32,13 @@ Public Class mostrardatos
     Public Sub guardar()
         Dim escribir As StreamWriter
         Dim añadirfinal As StreamWriter
+        ' A card already saved is not written again.
+        If guardadoactual = "si" Then Exit Sub
         Try
-            escribir = New StreamWriter(ruta + "ingresados.txt")
             añadirfinal = New StreamWriter(ruta + "carnets.txt", True)
-            ' Every call appends one more comma-joined line, so saving this form twice writes the
-            ' same record twice; the last field is only the photo file name, without its folder.
+            escribir = New StreamWriter(ruta + "ingresados.txt")
+            ' Appends one comma-joined line; the last field is only the photo file name, without
+            ' its folder.
             añadirfinal.Write(nomapelli.Text + "," + genero.Text + "," + edad.Text + "," + fecha.Text + "," + micarnet.Text + "," + imagenparaguardar + vbCrLf)
             ' ingresados.txt is overwritten, not appended, and holds only the count that includes
             ' this card, padded to three digits, e.g. 7 becomes "007".
@@ -53,6 +55,8 @@ Public Class mostrardatos
             MsgBox("Alumno guardado exitosamente", MsgBoxStyle.OkOnly, "Informacion de guardado...")
 
         Catch ex As Exception
+            If escribir IsNot Nothing Then escribir.Dispose()
+            If añadirfinal IsNot Nothing Then añadirfinal.Dispose()
             MsgBox("No se pudo guardar el carnet revise su instalacion.", MsgBoxStyle.Critical, "Error al guardar carnet.")
         End Try
     End Sub

@@ -3,13 +3,14 @@ Imports System.Text.RegularExpressions
 Imports carnetfacilcreador
 
 Public Class InicioTests
-    ''' <summary>Notes the card that mostrardatos shows; then saves it with Guardar Codigo and closes it, or just closes it.</summary>
+    ''' <summary>Notes the card that mostrardatos shows; then saves it with Guardar Codigo, presses Guardar again and closes it, or just closes it.</summary>
     Private Shared Function Card(ByVal shown As List(Of String), ByVal save As Boolean) As Action(Of Form)
         Return Sub(m)
                    Dim c As mostrardatos = DirectCast(m, mostrardatos)
                    shown.Add(String.Join("|", c.nomapelli.Text, c.genero.Text, c.edad.Text, c.fecha.Text, c.estudiantenu.Text, c.micarnet.Text, c.imagencarga.Image.Width))
                    If save Then
                        c.ButtonItem5.PerformClick()
+                       c.ButtonX3.PerformClick()
                        shown.Add("saved " & c.confirmacion.Visible)
                    End If
                    c.cerraraho.PerformClick()
