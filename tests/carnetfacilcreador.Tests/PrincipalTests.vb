@@ -3,7 +3,6 @@ Public Class PrincipalTests
     Public Sub FirstStartFromAnotherFolderAfterAFailedOneInstallsOnceAndTheMainWindowOpensEachForm()
         Ui.Run(Sub()
                    Directory.CreateDirectory(Installed(""))
-                   File.Delete("default.jpg")
                    Using dialogs As New Dialogs()
                        Forms.Principal.Show()
                        Assert.Equal({"Se Instalo la aplicacion para su correcta funcionalidad"}, dialogs.Messages)

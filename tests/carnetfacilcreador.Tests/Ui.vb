@@ -5,7 +5,7 @@ Imports System.Threading
 
 ''' <summary>
 ''' Runs the program's forms as the program joins them: each body on a fresh UI thread, so My.Forms
-''' hands out new forms, in a fresh current folder that holds default.jpg, as the program is started.
+''' hands out new forms, in a fresh current folder, where the program installs its folder.
 ''' </summary>
 Module Ui
     Public ReadOnly Property Forms As carnetfacilcreador.My.MyProject.MyForms
@@ -17,7 +17,6 @@ Module Ui
     Public Sub Run(ByVal body As Action)
         Dim folder As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
         Directory.CreateDirectory(folder)
-        File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "default.jpg"), Path.Combine(folder, "default.jpg"))
         Directory.SetCurrentDirectory(folder)
         Dim failure As Exception = Nothing
         Dim thread As New Thread(Sub()
