@@ -15,24 +15,24 @@ Public Class Principal
 
     End Sub
 
-    Private Sub ButtonX3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles nuevo.Click
+    Private Sub nuevo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles nuevo.Click
         ' Hide rather than close keeps this start form alive for returning.
         inicio.Show()
         Me.Hide()
     End Sub
 
-    Private Sub ButtonX1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles existente.Click
+    Private Sub existente_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles existente.Click
         revisarcarnet.Show()
         Me.Hide()
 
     End Sub
 
-    Private Sub ButtonX2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles salira.Click
+    Private Sub salira_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles salira.Click
 
         Application.Exit()
     End Sub
 
-    Private Sub ButtonX4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles revisar.Click
+    Private Sub revisar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles revisar.Click
         carnetingresados.Show()
         Me.Hide()
 
@@ -77,7 +77,7 @@ Public Class Principal
         ToolTip1.Active = True
     End Sub
     'minimizar al systray
-    Private Sub NotifyIcon1_MouseDoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles notificaciones.MouseDoubleClick
+    Private Sub notificaciones_MouseDoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles notificaciones.MouseDoubleClick
 
         maximizar()
 
@@ -103,7 +103,7 @@ Public Class Principal
 
     End Sub
 
-    Private Sub principal_Closing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub Principal_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ' Only the user's own close is cancelled, so the window hides to the tray; Application.Exit,
         ' Windows shutting down and the like end the app.
         If e.CloseReason = CloseReason.UserClosing Then

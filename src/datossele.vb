@@ -1,6 +1,6 @@
 Public Class datossele
 
-    Private Sub modificar_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub datossele_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Shows the focused list row in this form's fields. FocusedItem must be set and have
         ' subitems 1 to 5.
         numeroa.Text = carnetingresados.listacarnet.FocusedItem.Text

@@ -38,7 +38,7 @@ Public Class inicio
     ''' <summary>
     ''' The main button only prompts; generation runs from its two sub-items.
     ''' </summary>
-    Private Sub ButtonX1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btngenerar.Click
+    Private Sub btngenerar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btngenerar.Click
         MsgBox("selecciona una opcion de generacion e codigo, de la lista porfavor", MsgBoxStyle.OkOnly, "Informacion de generado...")
     End Sub
     Sub generarcodigo()
@@ -103,7 +103,7 @@ Public Class inicio
 
     End Sub
 
-    Private Sub TextBoxX1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles miedad.TextChanged
+    Private Sub miedad_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles miedad.TextChanged
         If IsNumeric(miedad.Text) Then
             ' Setting Text raises TextChanged again. The values written here, 100 or 0, end that
             ' loop on the next pass.
@@ -154,7 +154,7 @@ Public Class inicio
         Call cargarimagen()
     End Sub
 
-    Private Sub Label1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cargarinfo.Click
+    Private Sub cargarinfo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cargarinfo.Click
         Call cargarimagen()
     End Sub
     Sub cargarimagen()

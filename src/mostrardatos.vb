@@ -118,7 +118,7 @@ Public Class mostrardatos
 
     End Sub
 
-    Private Sub ButtonX4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cerraraho.Click
+    Private Sub cerraraho_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cerraraho.Click
         cerraractual()
     End Sub
 
@@ -162,7 +162,7 @@ Public Class mostrardatos
 
     End Sub
 
-    Private Sub mostrardatos_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyClass.Closing
+    Private Sub mostrardatos_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
 
     End Sub
 End Class

@@ -4,7 +4,7 @@ Public Class revisarcarnet
     Public carnetcomproba As String
 
 
-    Private Sub revisar_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub revisarcarnet_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         informacion()
 
@@ -67,7 +67,7 @@ Public Class revisarcarnet
         fechaingreso.Text = ""
     End Sub
 
-    Private Sub GroupPanel1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles panel.Click
+    Private Sub panel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles panel.Click
 
     End Sub
 
@@ -132,7 +132,7 @@ Public Class revisarcarnet
 
     End Sub
 
-    Private Sub cerrar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cerrarya.Click
+    Private Sub cerrarya_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cerrarya.Click
         Me.Close()
         Principal.Show()
     End Sub
