@@ -3,7 +3,7 @@ Public Class Principal
 
     Private Sub Principal_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         informacionenbotones()
-        ' True means the folder already existed, so the message appears only after a fresh setup.
+        ' True means setup had already run, so the message appears only after a fresh setup.
         If instalacion() = True Then
         Else
             MsgBox("Se Instalo la aplicacion para su correcta funcionalidad", , "Instalcion exitosa")

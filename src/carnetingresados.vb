@@ -4,7 +4,7 @@ Public Class carnetingresados
     ''' This is read once when the form is created. It is joined straight to "carnets.txt", so it
     ''' must end with a path separator.
     ''' </summary>
-    Private carnets As String = Principal.rutainstalacion
+    Private ruta As String = Principal.rutainstalacion
     Private separador As String
     Public carnet As String
     Public nombre As String
@@ -35,7 +35,7 @@ Public Class carnetingresados
         Dim itemList As ListViewItem
         Dim Numero As Integer 'numerador
         Try
-            lector = New IO.StreamReader(carnets & "carnets.txt")
+            lector = New IO.StreamReader(ruta & "carnets.txt")
             Numero = 0 'la variable se inicia en 0
             itemList = New ListViewItem
             carnetgeneral = lector.ReadLine 'leemos la linea actual
@@ -75,11 +75,11 @@ Public Class carnetingresados
             fila.Selected = False
             fila.ForeColor = listacarnet.ForeColor
         Next
-        Dim items As ListViewItem = listacarnet.FindItemWithText(cajabusca.Text)
-        If Not items Is Nothing Then
-            items.Selected = True
-            items.ForeColor = Color.Red
-            items.EnsureVisible()
+        Dim encontrado As ListViewItem = listacarnet.FindItemWithText(cajabusca.Text)
+        If Not encontrado Is Nothing Then
+            encontrado.Selected = True
+            encontrado.ForeColor = Color.Red
+            encontrado.EnsureVisible()
 
         End If
     End Sub

@@ -11,7 +11,7 @@ Public Class mostrardatos
     Private Sub mostrardatos_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         informacionenbotones()
-        cargardatosformualrioanterior()
+        cargardatosformularioanterior()
 
 
 
@@ -74,7 +74,7 @@ Public Class mostrardatos
         guardar()
 
     End Sub
-    Public Sub cargardatosformualrioanterior()
+    Public Sub cargardatosformularioanterior()
         ' Each card shown starts unsaved, as the designer starts the form.
         guardadoactual = "no"
         confirmacion.Visible = False
